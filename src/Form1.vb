@@ -297,6 +297,30 @@ Public Class Form1
         srData.Close()
     End Sub
 
+    Private Sub WriteDefaultData(ByVal notUsed As Boolean)
+        ' The record for a day whose page can't be read: no rainfall and the month's default ETo.
+        Dim eTo As String = ""
+        Dim srData As New StreamWriter(appPath & "\data.txt")
+        CheckEto(eTo)
+        WriteLineToDataFile(Today.Date.AddDays(-1), 0, eTo, 0, 1, srData, False)
+        srData.Close()
+    End Sub
+
+    Private Sub CheckEto(ByRef eTo As String)
+        ' A missing, unreadable or too high ETo becomes the default ETo of the data's month.
+        If Not IsNumeric(eTo) OrElse Val(eTo) > My.Settings.MaxETo Then
+            eTo = Choose(Today.Date.AddDays(-1).Month, My.Settings.EToJAN, My.Settings.EToFEB, My.Settings.EToMAR, _
+                My.Settings.EToAPR, My.Settings.EToMAY, My.Settings.EToJUN, My.Settings.EToJUL, My.Settings.EToAUG, _
+                My.Settings.EToSEP, My.Settings.EToOCT, My.Settings.EToNOV, My.Settings.EToDEC)
+        End If
+    End Sub
+
+    Private Sub WriteLineToDataFile(ByVal dateOfData As Date, ByVal rainfall As String, ByVal eTo As String, _
+            ByVal effectiveRain As Decimal, ByVal Counter As Integer, ByVal srData As StreamWriter, ByVal notUsed As Boolean)
+        ' One line a day: date, rainfall, ETo, effective rainfall and the counter.
+        srData.WriteLine(Format(dateOfData, "yyyy-MM-dd") & "," & rainfall & "," & eTo & "," & effectiveRain & "," & Counter)
+    End Sub
+
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
     End Sub
