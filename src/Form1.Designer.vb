@@ -635,6 +635,7 @@ Partial Class Form1
         '
         'NumericUpDown1
         '
+        Me.NumericUpDown1.DataBindings.Add(New System.Windows.Forms.Binding("Value", My.MySettings.Default, "Threshold", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.NumericUpDown1.DecimalPlaces = 2
         Me.NumericUpDown1.Increment = New Decimal(New Integer() {1, 0, 0, 131072})
         Me.NumericUpDown1.Location = New System.Drawing.Point(117, 251)

@@ -140,6 +140,14 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
+    Public Sub SavedThresholdOutlastsRestart()
+        OpenForm().NumericUpDown1.Value = 0.35D
+        form.Button4.PerformClick()
+        settings.Reload()
+        Assert.Equal(0.35D, settings.Threshold)
+    End Sub
+
+    <Fact>
     Public Sub ChosenUnitTurnsGreen()
         OpenForm().RadioButton2.PerformClick()
         Assert.True(settings.Units_mm)
