@@ -22,7 +22,6 @@ Public Class Form1Tests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         If form IsNot Nothing Then form.Dispose()
-        settings.Reset()
     End Sub
 
     Private Function OpenForm() As Global.DorraRio.Form1
@@ -89,15 +88,9 @@ Public Class Form1Tests
         Return ClickForMessage(form.Button1)
     End Function
 
-    ' The fields of data.txt: date, rainfall, ETo, effective rainfall, counter.
-    Private Function DataLine() As String()
-        Dim lines = File.ReadAllLines(Path.Combine(appPath, "data.txt"))
-        Assert.Single(lines)
-        Return lines(0).Split(","c)
-    End Function
-
+    ' data.txt holds one line: date, rainfall, ETo, effective rainfall, counter.
     Private Sub AssertRecord(rainfall As Decimal, eTo As Decimal, effectiveRain As Decimal)
-        Dim fields = DataLine()
+        Dim fields = Assert.Single(File.ReadAllLines(Path.Combine(appPath, "data.txt"))).Split(","c)
         Assert.Equal(yesterday.ToString("yyyy-MM-dd"), fields(0))
         Assert.Equal(rainfall, CDec(fields(1)))
         Assert.Equal(eTo, CDec(fields(2)))
