@@ -39,7 +39,7 @@ Public Class Form1
             If File.Exists(My.Settings.FileLocation) Then
                 ' The file is always parsed from this working copy, whichever source is chosen. If
                 ' the local file is absent, the copy is skipped and the read below uses whatever
-                ' working copy is already there.
+                ' working copy is already there; with none, the error is shown.
                 File.Copy(My.Settings.FileLocation, appPath & "\somefile.html", True)
             End If
         Else
@@ -52,7 +52,13 @@ Public Class Form1
             End Try
         End If
 
-        Dim fileReader As New System.IO.StreamReader(appPath & "\somefile.html")
+        Dim fileReader As System.IO.StreamReader
+        Try
+            fileReader = New System.IO.StreamReader(appPath & "\somefile.html")
+        Catch ex As Exception
+            MsgBox(ex.Message)
+            Exit Sub
+        End Try
 
         While Not fileReader.EndOfStream
             LastDataLine = fileReader.ReadLine
@@ -61,8 +67,8 @@ Public Class Form1
             ' after it must hold that row's time cell.
             If InStr(LastDataLine, ">" & dateString & "<") <> 0 Then
                 LastDataLine = fileReader.ReadLine
-                ' Only today's 00:00 row fills rainfall and ETo. The scan does not stop here, so a
-                ' later matching 00:00 row overwrites earlier values.
+                ' Only today's 00:00 row fills rainfall and ETo and marks the day as found. The scan
+                ' does not stop here, so a later matching 00:00 row overwrites earlier values.
                 If InStr(LastDataLine, ">00:00" & "<") <> 0 Then
                     foundCurrentData = True
                     ' Each cell sits on its own line, and columns are counted from 1 starting at
@@ -97,7 +103,6 @@ Public Class Form1
                 ' ":00<" matches any whole-hour row. Exit While stops at the first such row for
                 ' today, once its rainfall column has been read.
                 If InStr(LastDataLine, ":00" & "<") <> 0 Then
-                    foundCurrentData = True
                     For x = 1 To My.Settings.NumCol
 
                         LastDataLine = fileReader.ReadLine()
@@ -119,11 +124,11 @@ Public Class Form1
             Exit Sub
         End If
         fileReader.Close()
-        decRain = rainfall
-        eftRain = currentRainfall
-        ' Option Strict is off, so the strings are converted to numbers here. For example, 0.50 -
+        decRain = Val(rainfall)
+        eftRain = Val(currentRainfall)
+        ' Val turns the strings into numbers, and an empty cell into 0. For example, 0.50 -
         ' 0.10 + 0.25 = 0.65, which is then stored back as text.
-        rainfall = rainfall - My.Settings.RainfallTodayExtra + currentRainfall
+        rainfall = Val(rainfall) - My.Settings.RainfallTodayExtra + Val(currentRainfall)
 
         If rainfall < 0 Then
             rainfall = 0
@@ -138,9 +143,9 @@ Public Class Form1
         End If
         If My.Settings.Units_mm = True Then
             MessageBox.Show("Date of data: " & yesterday & vbCrLf & _
-                        "ETo: " & Format(eTo * 1 / (25.4), "00.000") & " mm" & vbCrLf & _
-            "Rainfall: " & Format(rainfall * 1 / (25.4), "00.00") & " mm" & vbCrLf & _
-            "Rainfall since midnight: " & Format(currentRainfall * 1 / (25.4), "00.00") & " mm")
+                        "ETo: " & Format(Val(eTo) * 25.4, "00.000") & " mm" & vbCrLf & _
+            "Rainfall: " & Format(rainfall * 25.4, "00.00") & " mm" & vbCrLf & _
+            "Rainfall since midnight: " & Format(Val(currentRainfall) * 25.4, "00.00") & " mm")
         End If
 
     End Sub
@@ -193,7 +198,10 @@ Public Class Form1
             End Try
         End If
 
-
+        If Not File.Exists(appPath & "\somefile.html") Then
+            WriteDefaultData(False)
+            Exit Sub
+        End If
         Dim fileReader As New System.IO.StreamReader(appPath & "\somefile.html")
 
         While Not fileReader.EndOfStream
@@ -229,7 +237,6 @@ Public Class Form1
             If InStr(LastDataLine, ">" & dateString & "<") <> 0 Then
                 LastDataLine = fileReader.ReadLine
                 If InStr(LastDataLine, ":00" & "<") <> 0 Then
-                    foundCurrentData = True
                     If InStr(LastDataLine, "00:00" & "<") <> 0 Then
                         midnight = True
                     End If
@@ -260,7 +267,7 @@ Public Class Form1
         If midnight Then
             currentRainfall = 0
         Else
-            rainfall = rainfall - My.Settings.RainfallTodayExtra + currentRainfall
+            rainfall = Val(rainfall) - My.Settings.RainfallTodayExtra + Val(currentRainfall)
 
             If rainfall < 0 Then
                 rainfall = 0
@@ -268,7 +275,7 @@ Public Class Form1
         End If
         ' The amount added on this run is saved so that the next run subtracts it before adding
         ' its own.
-        My.Settings.RainfallTodayExtra = currentRainfall
+        My.Settings.RainfallTodayExtra = Val(currentRainfall)
         ' Settings are persisted before the data file is written.
         My.Settings.Save()
         If foundCurrentData = False Then

@@ -42,9 +42,9 @@ Public Class Form1Tests
     End Function
 
     ' Today's rows newest first, then yesterday's.
-    Private Function TodaysPage(Optional midnightEto As String = "0.30") As String
+    Private Function TodaysPage(Optional midnightEto As String = "0.30", Optional midnightRain As String = "0.50") As String
         Return Row(Today, "02:00", "0.25", "0.31") & Row(Today, "01:00", "0.20", "0.30") &
-            Row(Today, "00:00", "0.50", midnightEto) & Row(yesterday, "23:00", "0.40", "0.29")
+            Row(Today, "00:00", midnightRain, midnightEto) & Row(yesterday, "23:00", "0.40", "0.29")
     End Function
 
     Private Function WritePage(page As String) As String
@@ -160,6 +160,10 @@ Public Class Form1Tests
     Public Sub TestShowsDayFromLocalFile()
         OpenForm().TextBox1.Text = WritePage(TodaysPage())
         Assert.Equal(ExpectedTestMessage(), ClickForMessage(form.Button2))
+        ' In millimetres, the rainfall shown is the day's total with the rain since midnight.
+        form.RadioButton2.PerformClick()
+        Assert.Equal("Date of data: " & yesterday & vbCrLf & "ETo: 07.620 mm" & vbCrLf &
+            "Rainfall: 19.05 mm" & vbCrLf & "Rainfall since midnight: 06.35 mm", ClickForMessage(form.Button2))
     End Sub
 
     <Fact>
@@ -184,9 +188,29 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub TestWithoutTodaysRowSaysSo()
-        OpenForm().TextBox1.Text = WritePage(Row(yesterday, "00:00", "0.50", "0.30"))
-        Assert.Equal("Could not find correct day and time in file", ClickForMessage(form.Button2))
+    Public Sub TestWithoutTodaysMidnightRowSaysSo()
+        OpenForm()
+        For Each page In {Row(yesterday, "00:00", "0.50", "0.30"), Row(Today, "01:00", "0.20", "0.30")}
+            form.TextBox1.Text = WritePage(page)
+            Assert.Equal("Could not find correct day and time in file", ClickForMessage(form.Button2))
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub EmptyRainfallCellCountsAsZero()
+        OpenForm().TextBox1.Text = WritePage(TodaysPage(midnightRain:=""))
+        Assert.Contains("Rainfall: 0.00 inch", ClickForMessage(form.Button2))
+        Assert.Null(ClickSwitch())
+        AssertRecord(0.25D, 0.3D, 0.25D)
+    End Sub
+
+    <Fact>
+    Public Sub MissingFileWithoutWorkingCopyIsReported()
+        File.Delete(Path.Combine(appPath, "somefile.html"))
+        OpenForm().TextBox1.Text = Path.Combine(Path.GetTempPath(), "dorrario-missing.html")
+        Assert.Contains("somefile.html", ClickForMessage(form.Button2))
+        Assert.Null(ClickSwitch())
+        AssertRecord(0D, DefaultEto(), 0D)
     End Sub
 
     <Fact>
@@ -218,9 +242,12 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub SwitchWithoutTodaysRowWritesDefault()
-        OpenForm().TextBox1.Text = WritePage(Row(yesterday, "00:00", "0.50", "0.30"))
-        Assert.Equal("Could not find correct day and time in file", ClickSwitch())
-        AssertRecord(0D, DefaultEto(), 0D)
+    Public Sub SwitchWithoutTodaysMidnightRowWritesDefault()
+        OpenForm()
+        For Each page In {Row(yesterday, "00:00", "0.50", "0.30"), Row(Today, "01:00", "0.20", "0.30")}
+            form.TextBox1.Text = WritePage(page)
+            Assert.Equal("Could not find correct day and time in file", ClickSwitch())
+            AssertRecord(0D, DefaultEto(), 0D)
+        Next
     End Sub
 End Class
