@@ -188,11 +188,13 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub TestWithoutTodaysMidnightRowSaysSo()
+    Public Sub WithoutTodaysMidnightRowTestSaysSoAndSwitchWritesDefault()
         OpenForm()
         For Each page In {Row(yesterday, "00:00", "0.50", "0.30"), Row(Today, "01:00", "0.20", "0.30")}
             form.TextBox1.Text = WritePage(page)
             Assert.Equal("Could not find correct day and time in file", ClickForMessage(form.Button2))
+            Assert.Equal("Could not find correct day and time in file", ClickSwitch())
+            AssertRecord(0D, DefaultEto(), 0D)
         Next
     End Sub
 
@@ -239,15 +241,5 @@ Public Class Form1Tests
         form.TextBox2.Text = "http://127.0.0.1:" & FreePort() & "/hourly.html"
         Assert.Null(ClickSwitch())
         AssertRecord(0D, DefaultEto(), 0D)
-    End Sub
-
-    <Fact>
-    Public Sub SwitchWithoutTodaysMidnightRowWritesDefault()
-        OpenForm()
-        For Each page In {Row(yesterday, "00:00", "0.50", "0.30"), Row(Today, "01:00", "0.20", "0.30")}
-            form.TextBox1.Text = WritePage(page)
-            Assert.Equal("Could not find correct day and time in file", ClickSwitch())
-            AssertRecord(0D, DefaultEto(), 0D)
-        Next
     End Sub
 End Class
