@@ -20,12 +20,9 @@ Public Class Form1
         Dim eTo As String
         Dim rainfall As String
         Dim currentRainfall As String
-        Dim dateOfData As Date
         Dim decRain As Decimal
         Dim eftRain As Decimal
-        Dim Counter As Integer = 1
         Dim dateString As String
-        Dim yesterdayDateString As String
         Dim LastDataLine As String = ""
 
         Dim foundCurrentData As Boolean
@@ -33,7 +30,6 @@ Public Class Form1
         dateString = Date.Now.Day
         ' Values from today's 00:00 row are reported and written under yesterday's date.
         Dim yesterday As Date = Today.Date.AddDays(-1)
-        yesterdayDateString = yesterday.Day
 
         If My.Settings.SelectFile = True Then
             If File.Exists(My.Settings.FileLocation) Then
@@ -159,19 +155,14 @@ Public Class Form1
         Dim eTo As String
         Dim rainfall As String
         Dim currentRainfall As String
-        Dim dateOfData As Date
-        Dim decRain As Decimal
         Dim Counter As Integer = 1
         Dim dateString As String
-        Dim yesterdayDateString As String
         Dim LastDataLine As String = ""
 
         Dim foundCurrentData As Boolean
         foundCurrentData = False
         dateString = Date.Now.Day
         Dim yesterday As Date = Today.Date.AddDays(-1)
-        yesterdayDateString = yesterday.Day
-        Dim decimalRainTodayExtra As Decimal
         Dim decimalEffectiveRain As Decimal
         Dim midnight As Boolean
         Dim srData As StreamWriter
