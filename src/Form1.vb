@@ -65,7 +65,7 @@ Public Class Form1
                 LastDataLine = fileReader.ReadLine
                 ' Only today's 00:00 row fills rainfall and ETo and marks the day as found. The scan
                 ' does not stop here, so a later matching 00:00 row overwrites earlier values.
-                If InStr(LastDataLine, ">00:00" & "<") <> 0 Then
+                If InStr(LastDataLine, ">00:00<") <> 0 Then
                     foundCurrentData = True
                     ' Each cell sits on its own line, and columns are counted from 1 starting at
                     ' the line after the time cell. Exactly NumCol lines are consumed.
@@ -98,7 +98,7 @@ Public Class Form1
                 LastDataLine = fileReader.ReadLine
                 ' ":00<" matches any whole-hour row. Exit While stops at the first such row for
                 ' today, once its rainfall column has been read.
-                If InStr(LastDataLine, ":00" & "<") <> 0 Then
+                If InStr(LastDataLine, ":00<") <> 0 Then
                     For x = 1 To My.Settings.NumCol
 
                         LastDataLine = fileReader.ReadLine()
@@ -200,7 +200,7 @@ Public Class Form1
 
             If InStr(LastDataLine, ">" & dateString & "<") <> 0 Then
                 LastDataLine = fileReader.ReadLine
-                If InStr(LastDataLine, ">00:00" & "<") <> 0 Then
+                If InStr(LastDataLine, ">00:00<") <> 0 Then
                     foundCurrentData = True
 
                     For x = 1 To My.Settings.NumCol
@@ -227,8 +227,8 @@ Public Class Form1
 
             If InStr(LastDataLine, ">" & dateString & "<") <> 0 Then
                 LastDataLine = fileReader.ReadLine
-                If InStr(LastDataLine, ":00" & "<") <> 0 Then
-                    If InStr(LastDataLine, "00:00" & "<") <> 0 Then
+                If InStr(LastDataLine, ":00<") <> 0 Then
+                    If InStr(LastDataLine, "00:00<") <> 0 Then
                         midnight = True
                     End If
                     For x = 1 To My.Settings.NumCol
