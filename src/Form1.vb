@@ -21,7 +21,7 @@ Public Class Form1
         Dim rainfall As String
         Dim currentRainfall As String
         Dim decRain As Decimal
-        Dim eftRain As Decimal
+        Dim decCurrentRain As Decimal
         Dim dateString As String
         Dim LastDataLine As String = ""
 
@@ -121,7 +121,7 @@ Public Class Form1
         End If
         fileReader.Close()
         decRain = Val(rainfall)
-        eftRain = Val(currentRainfall)
+        decCurrentRain = Val(currentRainfall)
         ' Val turns the strings into numbers, and an empty cell into 0. For example, 0.50 -
         ' 0.10 + 0.25 = 0.65, which is then stored back as text.
         rainfall = Val(rainfall) - My.Settings.RainfallTodayExtra + Val(currentRainfall)
@@ -134,7 +134,7 @@ Public Class Form1
             MessageBox.Show("Date of data: " & yesterday & vbCrLf & _
                         "ETo: " & eTo & " inch" & vbCrLf & _
             "Rainfall: " & Format(decRain, "0.00") & " inch" & vbCrLf & _
-            "Rainfall since midnight: " & Format(eftRain, "0.00") & " inch")
+            "Rainfall since midnight: " & Format(decCurrentRain, "0.00") & " inch")
 
         End If
         If My.Settings.Units_mm = True Then
