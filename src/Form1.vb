@@ -141,7 +141,7 @@ Public Class Form1
             MessageBox.Show("Date of data: " & yesterday & vbCrLf & _
                         "ETo: " & Format(Val(eTo) * 25.4, "00.000") & " mm" & vbCrLf & _
             "Rainfall: " & Format(rainfall * 25.4, "00.00") & " mm" & vbCrLf & _
-            "Rainfall since midnight: " & Format(Val(currentRainfall) * 25.4, "00.00") & " mm")
+            "Rainfall since midnight: " & Format(decCurrentRain * 25.4, "00.00") & " mm")
         End If
 
     End Sub
